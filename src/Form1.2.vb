@@ -59,9 +59,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosing(ByVal sender As Object, _
-                                  ByVal e As System.Windows.Forms.FormClosingEventArgs)
+                                  ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' The save prompt is skipped entirely when neither condition holds.
-        If TextBox1.Modified Or HTMLFileName = "untitled.hmtl" Then
+        If TextBox1.Modified Or HTMLFileName = "untitled.html" Then
             response = MessageBox.Show("Do you want to save the changes", _
                                        "New Document", MessageBoxButtons.YesNoCancel)
             If response = DialogResult.Cancel Then
@@ -80,7 +80,7 @@ Partial Public Class Form1
     End Sub
 
     'CODE EDITOR FORM------------------------------------------------------------------------------
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This name is offered as the default in the save dialog on exit.
         HTMLFileName = "untitled.html"
         'ADD TARGET IN DROP DOWN LIST IN INSERT LINKS---------------------------------------------------------
@@ -289,7 +289,7 @@ Partial Public Class Form1
     Private Sub updownRed_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs)
     End Sub
 
-    Private Sub PictureBox49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox49.Click
         TextBox1.SelectedText = "#" & Hex(PictureBox49.BackColor.R).PadLeft(2, "0"c) & Hex(PictureBox49.BackColor.G).PadLeft(2, "0"c) & Hex(PictureBox49.BackColor.B).PadLeft(2, "0"c)
         TextBox1.Focus()
     End Sub
@@ -298,7 +298,7 @@ Partial Public Class Form1
     ''' Keeps the red, green and blue up-downs in step with the custom swatch whenever its color
     ''' changes.
     ''' </summary>
-    Private Sub PictureBox49_BackColorChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox49_BackColorChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox49.BackColorChanged
         'set RGB controls
         updownRed.Value = PictureBox49.BackColor.R
         updownGreen.Value = PictureBox49.BackColor.G

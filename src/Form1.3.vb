@@ -52,7 +52,7 @@ Partial Public Class Form1
         TextBox1.Font = New Font(TextBox1.Font.Name, EditorFontSize.Value)
     End Sub
 
-    Private Sub btnUpdated_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnUpdated_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdated.Click
         TextBox1.SelectedText = "<p align=""left"">Updated on " & Format(Now(), "MMMM dd, yyyy") & " at " & Format(Now(), "h:mm:ss tt") & ".</p>"
         TextBox1.Focus()
     End Sub
@@ -61,7 +61,7 @@ Partial Public Class Form1
     ''' Replaces every match in the whole document, not just the selection, and scans left to right
     ''' so that matches never overlap.
     ''' </summary>
-    Private Sub btnSearchReplace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSearchReplace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearchReplace.Click
         Dim search, replace, mytext, filtertext As String
         Dim i As Integer
 
@@ -611,7 +611,7 @@ Partial Public Class Form1
         TextBox1.Focus()
     End Sub
 
-    Private Sub btnDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDate.Click
         TextBox1.SelectedText = Format(Now(), "dddd, MMMM dd, yyyy")
         TextBox1.Focus()
     End Sub

@@ -438,7 +438,7 @@ Partial Public Class Form1
         Me.TextBox1.SelectedText = "&#35;" : Me.TextBox1.Focus()
     End Sub
 
-    Private Sub Form1_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
 
         ' Changing Width or Height inside Resize raises Resize again. The second pass finds the
         ' form at or above the minimum and changes nothing more.

@@ -1,0 +1,62 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports HTML_Editor_2010
+Imports Xunit
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives Form1 as a user would: each button is clicked on its own tab, and each modal dialog is
+''' answered from a timer that gives up after five seconds.
+''' </summary>
+Public Module Editor
+
+    Public Function OpenEditor() As Form1
+        Dim form As New Form1()
+        form.Show()
+        Return form
+    End Function
+
+    ''' <summary>Selects the tab that holds the control, then clicks it.</summary>
+    Public Sub Click(form As Form1, control As Control)
+        Dim page As Control = control.Parent
+        Do Until TypeOf page Is TabPage
+            page = page.Parent
+        Loop
+        form.TabControl2.SelectedTab = DirectCast(page, TabPage)
+        If TypeOf control Is Button Then
+            DirectCast(control, Button).PerformClick()
+        Else
+            GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+        End If
+    End Sub
+
+    ''' <summary>Runs the action on the first modal form other than an editor that opens.</summary>
+    Public Sub WhenDialogOpens(action As Action(Of Form))
+        Dim ticks As Integer = 0
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                ticks += 1
+                For Each open As Form In Application.OpenForms
+                    If Not TypeOf open Is Form1 AndAlso open.Visible Then
+                        timer.Stop()
+                        action(open)
+                        Return
+                    End If
+                Next
+                If ticks > 50 Then timer.Stop()
+            End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>Answers the next message box and returns a box that receives its text.</summary>
+    Public Function Answer(result As DialogResult) As String()
+        Dim seen(0) As String
+        WhenDialogOpens(Sub(box)
+                            seen(0) = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                            box.DialogResult = result
+                        End Sub)
+        Return seen
+    End Function
+End Module
