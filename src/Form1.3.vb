@@ -258,7 +258,7 @@ Partial Public Class Form1
 
         ' Item 0 in the target list means no target attribute. btnLinkReset_Click also puts the
         ' list back on index 0.
-        If Not comboLinkTarget.SelectedIndex = 0 Then linkstring = linkstring + " target=""" + comboLinkTarget.Items(comboLinkTarget.SelectedIndex) + """"
+        If Not comboLinkTarget.SelectedIndex = 0 Then linkstring = linkstring + " target=""" + comboLinkTarget.Text + """"
 
 
         ' Exactly one of these three lines applies once the checks above pass. Each one closes the

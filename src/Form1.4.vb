@@ -491,6 +491,13 @@ Partial Public Class Form1
             e.Handled = True
         End If
 
+        ' Enter reaches KeyPress as character code 13. The list and line break tools split lines on
+        ' vbCrLf, so Enter puts in both characters.
+        If e.KeyChar = Convert.ToChar(13) Then
+            DirectCast(sender, TextBox).SelectedText = vbCrLf
+            e.Handled = True
+        End If
+
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged

@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports System.Windows.Forms
 Imports Xunit
 
@@ -18,6 +19,21 @@ Public Class InsertTabsTests
             Click(form, form.btnListItem5)
             Assert.Equal(String.Join(vbCrLf, Enumerable.Repeat("<li></li>", 5)), form.TextBox1.Text)
             Assert.Equal(4, form.TextBox1.SelectionStart)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LinesTypedWithEnterBecomeOneItemEach()
+        Using form = OpenEditor()
+            form.TextBox1.Text = ""
+            For Each key In "one" & vbCr & "two"
+                ' A key reaches the editor as a WM_CHAR message.
+                GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.TextBox1, {Message.Create(form.TextBox1.Handle, &H102, New IntPtr(AscW(key)), IntPtr.Zero)})
+            Next
+            Assert.Equal("one" & vbCrLf & "two", form.TextBox1.Text)
+            form.TextBox1.SelectAll()
+            Click(form, form.btnListNumbers)
+            Assert.Contains("<li>one</li>" & vbCrLf & "<li>two</li>", form.TextBox1.Text)
         End Using
     End Sub
 
@@ -79,6 +95,19 @@ Public Class InsertTabsTests
             form.TextBox1.Text = ""
             Click(form, form.btnEmailLink)
             Assert.StartsWith("<a href=""mailto:", form.TextBox1.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LinkTargetTypedIntoTheListIsUsed()
+        Using form = OpenEditor()
+            form.txtLinkURL.Text = "b.html"
+            form.txtLinkText.Text = "B"
+            form.comboLinkTarget.SelectedIndex = -1
+            form.comboLinkTarget.Text = "main"
+            form.TextBox1.Text = ""
+            Click(form, form.btnLinkInsert)
+            Assert.Equal("<a href=""b.html"" target=""main"">B</a>", form.TextBox1.Text)
         End Using
     End Sub
 
