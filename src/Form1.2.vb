@@ -71,7 +71,10 @@ Partial Public Class Form1
             ElseIf response = DialogResult.Yes Then
                 SaveFileDialog1.Filter = "HTML Files (*.htm, *.html)|*.htm;*.html|Text Files (*.txt)|*.txt"
                 SaveFileDialog1.FileName = HTMLFileName
-                SaveFileDialog1.ShowDialog()
+                If SaveFileDialog1.ShowDialog() = DialogResult.Cancel Then
+                    e.Cancel = True
+                    Exit Sub
+                End If
                 ' False overwrites the file rather than appending to it.
                 My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, TextBox1.Text, False)
             End If

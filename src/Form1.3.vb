@@ -184,7 +184,9 @@ Partial Public Class Form1
             ElseIf response = Windows.Forms.DialogResult.Yes Then
                 SaveFileDialog1.Filter = "HTML Files (*.htm, *.html)|*.htm;*.html|Text Files (*.txt)|*.txt"
                 SaveFileDialog1.FileName = HTMLFileName
-                SaveFileDialog1.ShowDialog()
+                If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
+                    Exit Sub
+                End If
                 My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, TextBox1.Text, False)
                 TextBox1.Clear()
             End If
@@ -310,7 +312,9 @@ Partial Public Class Form1
             ElseIf response = Windows.Forms.DialogResult.Yes Then
                 SaveFileDialog1.Filter = "HTML Files (*.htm, *.html)|*.htm;*.html|Text Files (*.txt)|*.txt"
                 SaveFileDialog1.FileName = HTMLFileName
-                SaveFileDialog1.ShowDialog()
+                If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
+                    Exit Sub
+                End If
                 My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, TextBox1.Text, False)
                 TextBox1.Clear()
                 TextBox1.Focus()
@@ -391,7 +395,9 @@ Partial Public Class Form1
         If HTMLFileName = "untitled.html" Then
             SaveFileDialog1.Filter = "HTML Files (*.htm, *.html)|*.htm;*.html|Text Files (*.txt)|*.txt"
             SaveFileDialog1.FileName = HTMLFileName
-            SaveFileDialog1.ShowDialog()
+            If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
+                Exit Sub
+            End If
             HTMLFileName = SaveFileDialog1.FileName
             Me.Text = "Ms. Rivera's HTML Editor - " & HTMLFileName
         End If

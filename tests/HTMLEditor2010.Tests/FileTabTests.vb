@@ -29,15 +29,18 @@ Public Class FileTabTests
     End Sub
 
     <Fact>
-    Public Sub NewAndOpenAnsweredCancelLeaveTheDocumentAsItWas()
+    Public Sub NewAndOpenCancelledAtThePromptOrTheSaveDialogLeaveTheDocumentAsItWas()
         Using form = OpenEditor()
             form.TextBox1.Text = "draft"
             For Each button In {form.btnFileNew, form.btnFileOpen}
-                Dim prompt = Answer(DialogResult.Cancel)
-                Click(form, button)
-                Assert.StartsWith("Do you want to save the changes", prompt(0))
-                Assert.Equal("draft", form.TextBox1.Text)
-                Assert.Equal(0, Strays)
+                For Each result In {DialogResult.Cancel, DialogResult.Yes}
+                    ' After Yes, the save dialog is the one stray that the watch cancels.
+                    Dim prompt = Answer(result)
+                    Click(form, button)
+                    Assert.StartsWith("Do you want to save the changes", prompt(0))
+                    Assert.Equal("draft", form.TextBox1.Text)
+                    Assert.Equal(If(result = DialogResult.Yes, 1, 0), Strays)
+                Next
             Next
         End Using
     End Sub
@@ -60,6 +63,10 @@ Public Class FileTabTests
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".html")
         Using form = OpenEditor()
             form.TextBox1.Text = "first"
+            File.Delete("untitled.html")
+            ' OpenEditor's watch cancels this first dialog.
+            Click(form, form.btnFileSave)
+            Assert.False(File.Exists("untitled.html"))
             ChooseFile(path)
             Click(form, form.btnFileSave)
             Assert.Equal("first", File.ReadAllText(path))

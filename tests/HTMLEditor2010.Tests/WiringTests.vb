@@ -58,12 +58,14 @@ Public Class WiringTests
     End Sub
 
     <Fact>
-    Public Sub ClosingAnUntitledDocumentAnsweredCancelKeepsTheWindowOpen()
+    Public Sub ClosingAnUntitledDocumentCancelledAtThePromptOrTheSaveDialogKeepsTheWindowOpen()
         Using form = OpenEditor()
-            Dim prompt = Answer(DialogResult.Cancel)
-            form.Close()
-            Assert.Equal("Do you want to save the changes", prompt(0))
-            Assert.True(form.Visible)
+            For Each result In {DialogResult.Cancel, DialogResult.Yes}
+                Dim prompt = Answer(result)
+                form.Close()
+                Assert.Equal("Do you want to save the changes", prompt(0))
+                Assert.True(form.Visible)
+            Next
         End Using
     End Sub
 End Class
