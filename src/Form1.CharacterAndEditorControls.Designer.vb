@@ -25,10 +25,10 @@ Partial Class Form1
     Friend WithEvents SpecialCharacter238 As System.Windows.Forms.Button
     Friend WithEvents SpecialCharacter237 As System.Windows.Forms.Button
     Friend WithEvents SpecialCharacter236 As System.Windows.Forms.Button
-    Friend WithEvents specialcharacter203 As System.Windows.Forms.Button
-    Friend WithEvents specialcharacter202 As System.Windows.Forms.Button
-    Friend WithEvents specialcharacter201 As System.Windows.Forms.Button
-    Friend WithEvents specialcharacter200 As System.Windows.Forms.Button
+    Friend WithEvents SpecialCharacter203 As System.Windows.Forms.Button
+    Friend WithEvents SpecialCharacter202 As System.Windows.Forms.Button
+    Friend WithEvents SpecialCharacter201 As System.Windows.Forms.Button
+    Friend WithEvents SpecialCharacter200 As System.Windows.Forms.Button
     Friend WithEvents SpecialCharacter235 As System.Windows.Forms.Button
     Friend WithEvents SpecialCharacter234 As System.Windows.Forms.Button
     Friend WithEvents SpecialCharacter233 As System.Windows.Forms.Button

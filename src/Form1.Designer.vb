@@ -7,10 +7,10 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
-        Me.Button37 = New System.Windows.Forms.Button
-        Me.Button36 = New System.Windows.Forms.Button
-        Me.Button35 = New System.Windows.Forms.Button
-        Me.Button34 = New System.Windows.Forms.Button
+        Me.btnBreak4 = New System.Windows.Forms.Button
+        Me.btnBreak3 = New System.Windows.Forms.Button
+        Me.btnBreak2 = New System.Windows.Forms.Button
+        Me.btnBreak1 = New System.Windows.Forms.Button
         Me.btnLinkReset = New System.Windows.Forms.Button
         Me.btnLinkInsertHTTP = New System.Windows.Forms.Button
         Me.btnLinkBrowseURL = New System.Windows.Forms.Button
@@ -23,9 +23,9 @@ Partial Class Form1
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
         Me.TabControl2 = New System.Windows.Forms.TabControl
         Me.TabFile = New System.Windows.Forms.TabPage
-        Me.CheckBox3 = New System.Windows.Forms.CheckBox
-        Me.CheckBox2 = New System.Windows.Forms.CheckBox
-        Me.CheckBox1 = New System.Windows.Forms.CheckBox
+        Me.chkParagraphIncludeBold = New System.Windows.Forms.CheckBox
+        Me.chkParagraphIncludeFontColor = New System.Windows.Forms.CheckBox
+        Me.chkParagraphIncludeFontSize = New System.Windows.Forms.CheckBox
         Me.btnParagraphJustified = New System.Windows.Forms.Button
         Me.btnParagraphWidth = New System.Windows.Forms.Button
         Me.btnFileNew = New System.Windows.Forms.Button
@@ -38,11 +38,11 @@ Partial Class Form1
         Me.btnFileSave = New System.Windows.Forms.Button
         Me.btnSuperscript = New System.Windows.Forms.Button
         Me.btnFileOpen = New System.Windows.Forms.Button
-        Me.Button14 = New System.Windows.Forms.Button
-        Me.btnParagraphLeft = New System.Windows.Forms.Button
-        Me.btnParagraphBlockquote = New System.Windows.Forms.Button
-        Me.btnBold = New System.Windows.Forms.Button
         Me.btnUnderline = New System.Windows.Forms.Button
+        Me.btnParagraphLeft = New System.Windows.Forms.Button
+        Me.btnParagraphRight = New System.Windows.Forms.Button
+        Me.btnBold = New System.Windows.Forms.Button
+        Me.btnItalic = New System.Windows.Forms.Button
         Me.btnParagraphCenter = New System.Windows.Forms.Button
         Me.TabEdit = New System.Windows.Forms.TabPage
         Me.btnSelectAll = New System.Windows.Forms.Button
@@ -189,10 +189,10 @@ Partial Class Form1
         Me.SpecialCharacter238 = New System.Windows.Forms.Button
         Me.SpecialCharacter237 = New System.Windows.Forms.Button
         Me.SpecialCharacter236 = New System.Windows.Forms.Button
-        Me.specialcharacter203 = New System.Windows.Forms.Button
-        Me.specialcharacter202 = New System.Windows.Forms.Button
-        Me.specialcharacter201 = New System.Windows.Forms.Button
-        Me.specialcharacter200 = New System.Windows.Forms.Button
+        Me.SpecialCharacter203 = New System.Windows.Forms.Button
+        Me.SpecialCharacter202 = New System.Windows.Forms.Button
+        Me.SpecialCharacter201 = New System.Windows.Forms.Button
+        Me.SpecialCharacter200 = New System.Windows.Forms.Button
         Me.SpecialCharacter235 = New System.Windows.Forms.Button
         Me.SpecialCharacter234 = New System.Windows.Forms.Button
         Me.SpecialCharacter233 = New System.Windows.Forms.Button
@@ -375,49 +375,49 @@ Partial Class Form1
         CType(Me.PictureBox50, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'Button37
+        'btnBreak4
         '
-        Me.Button37.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button37.Location = New System.Drawing.Point(113, 62)
-        Me.Button37.Margin = New System.Windows.Forms.Padding(2)
-        Me.Button37.Name = "Button37"
-        Me.Button37.Size = New System.Drawing.Size(180, 25)
-        Me.Button37.TabIndex = 84
-        Me.Button37.Text = "<br clear=""all"" /><br />"
-        Me.Button37.UseVisualStyleBackColor = True
+        Me.btnBreak4.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBreak4.Location = New System.Drawing.Point(113, 62)
+        Me.btnBreak4.Margin = New System.Windows.Forms.Padding(2)
+        Me.btnBreak4.Name = "btnBreak4"
+        Me.btnBreak4.Size = New System.Drawing.Size(180, 25)
+        Me.btnBreak4.TabIndex = 84
+        Me.btnBreak4.Text = "<br clear=""all"" /><br />"
+        Me.btnBreak4.UseVisualStyleBackColor = True
         '
-        'Button36
+        'btnBreak3
         '
-        Me.Button36.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button36.Location = New System.Drawing.Point(113, 36)
-        Me.Button36.Margin = New System.Windows.Forms.Padding(2)
-        Me.Button36.Name = "Button36"
-        Me.Button36.Size = New System.Drawing.Size(180, 25)
-        Me.Button36.TabIndex = 83
-        Me.Button36.Text = "<br clear=""all"" />"
-        Me.Button36.UseVisualStyleBackColor = True
+        Me.btnBreak3.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBreak3.Location = New System.Drawing.Point(113, 36)
+        Me.btnBreak3.Margin = New System.Windows.Forms.Padding(2)
+        Me.btnBreak3.Name = "btnBreak3"
+        Me.btnBreak3.Size = New System.Drawing.Size(180, 25)
+        Me.btnBreak3.TabIndex = 83
+        Me.btnBreak3.Text = "<br clear=""all"" />"
+        Me.btnBreak3.UseVisualStyleBackColor = True
         '
-        'Button35
+        'btnBreak2
         '
-        Me.Button35.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button35.Location = New System.Drawing.Point(113, 10)
-        Me.Button35.Margin = New System.Windows.Forms.Padding(2)
-        Me.Button35.Name = "Button35"
-        Me.Button35.Size = New System.Drawing.Size(180, 25)
-        Me.Button35.TabIndex = 82
-        Me.Button35.Text = "<br /><br />"
-        Me.Button35.UseVisualStyleBackColor = True
+        Me.btnBreak2.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBreak2.Location = New System.Drawing.Point(113, 10)
+        Me.btnBreak2.Margin = New System.Windows.Forms.Padding(2)
+        Me.btnBreak2.Name = "btnBreak2"
+        Me.btnBreak2.Size = New System.Drawing.Size(180, 25)
+        Me.btnBreak2.TabIndex = 82
+        Me.btnBreak2.Text = "<br /><br />"
+        Me.btnBreak2.UseVisualStyleBackColor = True
         '
-        'Button34
+        'btnBreak1
         '
-        Me.Button34.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button34.Location = New System.Drawing.Point(9, 10)
-        Me.Button34.Margin = New System.Windows.Forms.Padding(2)
-        Me.Button34.Name = "Button34"
-        Me.Button34.Size = New System.Drawing.Size(100, 77)
-        Me.Button34.TabIndex = 81
-        Me.Button34.Text = "Line Break" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "<br />"
-        Me.Button34.UseVisualStyleBackColor = True
+        Me.btnBreak1.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBreak1.Location = New System.Drawing.Point(9, 10)
+        Me.btnBreak1.Margin = New System.Windows.Forms.Padding(2)
+        Me.btnBreak1.Name = "btnBreak1"
+        Me.btnBreak1.Size = New System.Drawing.Size(100, 77)
+        Me.btnBreak1.TabIndex = 81
+        Me.btnBreak1.Text = "Line Break" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "<br />"
+        Me.btnBreak1.UseVisualStyleBackColor = True
         '
         'btnLinkReset
         '
@@ -548,9 +548,9 @@ Partial Class Form1
         'TabFile
         '
         Me.TabFile.BackColor = System.Drawing.Color.Transparent
-        Me.TabFile.Controls.Add(Me.CheckBox3)
-        Me.TabFile.Controls.Add(Me.CheckBox2)
-        Me.TabFile.Controls.Add(Me.CheckBox1)
+        Me.TabFile.Controls.Add(Me.chkParagraphIncludeBold)
+        Me.TabFile.Controls.Add(Me.chkParagraphIncludeFontColor)
+        Me.TabFile.Controls.Add(Me.chkParagraphIncludeFontSize)
         Me.TabFile.Controls.Add(Me.btnParagraphJustified)
         Me.TabFile.Controls.Add(Me.btnParagraphWidth)
         Me.TabFile.Controls.Add(Me.btnFileNew)
@@ -563,11 +563,11 @@ Partial Class Form1
         Me.TabFile.Controls.Add(Me.btnFileSave)
         Me.TabFile.Controls.Add(Me.btnSuperscript)
         Me.TabFile.Controls.Add(Me.btnFileOpen)
-        Me.TabFile.Controls.Add(Me.Button14)
-        Me.TabFile.Controls.Add(Me.btnParagraphLeft)
-        Me.TabFile.Controls.Add(Me.btnParagraphBlockquote)
-        Me.TabFile.Controls.Add(Me.btnBold)
         Me.TabFile.Controls.Add(Me.btnUnderline)
+        Me.TabFile.Controls.Add(Me.btnParagraphLeft)
+        Me.TabFile.Controls.Add(Me.btnParagraphRight)
+        Me.TabFile.Controls.Add(Me.btnBold)
+        Me.TabFile.Controls.Add(Me.btnItalic)
         Me.TabFile.Controls.Add(Me.btnParagraphCenter)
         Me.TabFile.Location = New System.Drawing.Point(4, 22)
         Me.TabFile.Name = "TabFile"
@@ -575,35 +575,35 @@ Partial Class Form1
         Me.TabFile.TabIndex = 14
         Me.TabFile.Text = "File"
         '
-        'CheckBox3
+        'chkParagraphIncludeBold
         '
-        Me.CheckBox3.AutoSize = True
-        Me.CheckBox3.Location = New System.Drawing.Point(760, 55)
-        Me.CheckBox3.Name = "CheckBox3"
-        Me.CheckBox3.Size = New System.Drawing.Size(97, 17)
-        Me.CheckBox3.TabIndex = 21
-        Me.CheckBox3.Text = "Include Bold"
-        Me.CheckBox3.UseVisualStyleBackColor = True
+        Me.chkParagraphIncludeBold.AutoSize = True
+        Me.chkParagraphIncludeBold.Location = New System.Drawing.Point(760, 55)
+        Me.chkParagraphIncludeBold.Name = "chkParagraphIncludeBold"
+        Me.chkParagraphIncludeBold.Size = New System.Drawing.Size(97, 17)
+        Me.chkParagraphIncludeBold.TabIndex = 21
+        Me.chkParagraphIncludeBold.Text = "Include Bold"
+        Me.chkParagraphIncludeBold.UseVisualStyleBackColor = True
         '
-        'CheckBox2
+        'chkParagraphIncludeFontColor
         '
-        Me.CheckBox2.AutoSize = True
-        Me.CheckBox2.Location = New System.Drawing.Point(760, 33)
-        Me.CheckBox2.Name = "CheckBox2"
-        Me.CheckBox2.Size = New System.Drawing.Size(131, 17)
-        Me.CheckBox2.TabIndex = 20
-        Me.CheckBox2.Text = "Include Font Color"
-        Me.CheckBox2.UseVisualStyleBackColor = True
+        Me.chkParagraphIncludeFontColor.AutoSize = True
+        Me.chkParagraphIncludeFontColor.Location = New System.Drawing.Point(760, 33)
+        Me.chkParagraphIncludeFontColor.Name = "chkParagraphIncludeFontColor"
+        Me.chkParagraphIncludeFontColor.Size = New System.Drawing.Size(131, 17)
+        Me.chkParagraphIncludeFontColor.TabIndex = 20
+        Me.chkParagraphIncludeFontColor.Text = "Include Font Color"
+        Me.chkParagraphIncludeFontColor.UseVisualStyleBackColor = True
         '
-        'CheckBox1
+        'chkParagraphIncludeFontSize
         '
-        Me.CheckBox1.AutoSize = True
-        Me.CheckBox1.Location = New System.Drawing.Point(760, 12)
-        Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.Size = New System.Drawing.Size(124, 17)
-        Me.CheckBox1.TabIndex = 19
-        Me.CheckBox1.Text = "Include Font Size"
-        Me.CheckBox1.UseVisualStyleBackColor = True
+        Me.chkParagraphIncludeFontSize.AutoSize = True
+        Me.chkParagraphIncludeFontSize.Location = New System.Drawing.Point(760, 12)
+        Me.chkParagraphIncludeFontSize.Name = "chkParagraphIncludeFontSize"
+        Me.chkParagraphIncludeFontSize.Size = New System.Drawing.Size(124, 17)
+        Me.chkParagraphIncludeFontSize.TabIndex = 19
+        Me.chkParagraphIncludeFontSize.Text = "Include Font Size"
+        Me.chkParagraphIncludeFontSize.UseVisualStyleBackColor = True
         '
         'btnParagraphJustified
         '
@@ -744,14 +744,14 @@ Partial Class Form1
         Me.btnFileOpen.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.btnFileOpen.UseVisualStyleBackColor = True
         '
-        'Button14
+        'btnUnderline
         '
-        Me.Button14.Image = CType(resources.GetObject("Button14.Image"), System.Drawing.Image)
-        Me.Button14.Location = New System.Drawing.Point(466, 46)
-        Me.Button14.Name = "Button14"
-        Me.Button14.Size = New System.Drawing.Size(46, 38)
-        Me.Button14.TabIndex = 9
-        Me.Button14.UseVisualStyleBackColor = True
+        Me.btnUnderline.Image = CType(resources.GetObject("btnUnderline.Image"), System.Drawing.Image)
+        Me.btnUnderline.Location = New System.Drawing.Point(466, 46)
+        Me.btnUnderline.Name = "btnUnderline"
+        Me.btnUnderline.Size = New System.Drawing.Size(46, 38)
+        Me.btnUnderline.TabIndex = 9
+        Me.btnUnderline.UseVisualStyleBackColor = True
         '
         'btnParagraphLeft
         '
@@ -765,17 +765,17 @@ Partial Class Form1
         Me.btnParagraphLeft.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         Me.btnParagraphLeft.UseVisualStyleBackColor = True
         '
-        'btnParagraphBlockquote
+        'btnParagraphRight
         '
-        Me.btnParagraphBlockquote.Image = My.Resources.Resources.para_right
-        Me.btnParagraphBlockquote.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.btnParagraphBlockquote.Location = New System.Drawing.Point(529, 59)
-        Me.btnParagraphBlockquote.Name = "btnParagraphBlockquote"
-        Me.btnParagraphBlockquote.Size = New System.Drawing.Size(100, 25)
-        Me.btnParagraphBlockquote.TabIndex = 14
-        Me.btnParagraphBlockquote.Text = "Right"
-        Me.btnParagraphBlockquote.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.btnParagraphBlockquote.UseVisualStyleBackColor = True
+        Me.btnParagraphRight.Image = My.Resources.Resources.para_right
+        Me.btnParagraphRight.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnParagraphRight.Location = New System.Drawing.Point(529, 59)
+        Me.btnParagraphRight.Name = "btnParagraphRight"
+        Me.btnParagraphRight.Size = New System.Drawing.Size(100, 25)
+        Me.btnParagraphRight.TabIndex = 14
+        Me.btnParagraphRight.Text = "Right"
+        Me.btnParagraphRight.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.btnParagraphRight.UseVisualStyleBackColor = True
         '
         'btnBold
         '
@@ -786,14 +786,14 @@ Partial Class Form1
         Me.btnBold.TabIndex = 7
         Me.btnBold.UseVisualStyleBackColor = True
         '
-        'btnUnderline
+        'btnItalic
         '
-        Me.btnUnderline.Image = CType(resources.GetObject("btnUnderline.Image"), System.Drawing.Image)
-        Me.btnUnderline.Location = New System.Drawing.Point(419, 46)
-        Me.btnUnderline.Name = "btnUnderline"
-        Me.btnUnderline.Size = New System.Drawing.Size(46, 38)
-        Me.btnUnderline.TabIndex = 8
-        Me.btnUnderline.UseVisualStyleBackColor = True
+        Me.btnItalic.Image = CType(resources.GetObject("btnItalic.Image"), System.Drawing.Image)
+        Me.btnItalic.Location = New System.Drawing.Point(419, 46)
+        Me.btnItalic.Name = "btnItalic"
+        Me.btnItalic.Size = New System.Drawing.Size(46, 38)
+        Me.btnItalic.TabIndex = 8
+        Me.btnItalic.UseVisualStyleBackColor = True
         '
         'btnParagraphCenter
         '
@@ -1723,10 +1723,10 @@ Partial Class Form1
         Me.TabBreaks.BackColor = System.Drawing.Color.Transparent
         Me.TabBreaks.Controls.Add(Me.btnReplaceEntersWithBR)
         Me.TabBreaks.Controls.Add(Me.btnNOBR)
-        Me.TabBreaks.Controls.Add(Me.Button37)
-        Me.TabBreaks.Controls.Add(Me.Button36)
-        Me.TabBreaks.Controls.Add(Me.Button35)
-        Me.TabBreaks.Controls.Add(Me.Button34)
+        Me.TabBreaks.Controls.Add(Me.btnBreak4)
+        Me.TabBreaks.Controls.Add(Me.btnBreak3)
+        Me.TabBreaks.Controls.Add(Me.btnBreak2)
+        Me.TabBreaks.Controls.Add(Me.btnBreak1)
         Me.TabBreaks.Location = New System.Drawing.Point(4, 22)
         Me.TabBreaks.Name = "TabBreaks"
         Me.TabBreaks.Padding = New System.Windows.Forms.Padding(3)
@@ -1803,10 +1803,10 @@ Partial Class Form1
         Me.TabCharacters.Controls.Add(Me.SpecialCharacter238)
         Me.TabCharacters.Controls.Add(Me.SpecialCharacter237)
         Me.TabCharacters.Controls.Add(Me.SpecialCharacter236)
-        Me.TabCharacters.Controls.Add(Me.specialcharacter203)
-        Me.TabCharacters.Controls.Add(Me.specialcharacter202)
-        Me.TabCharacters.Controls.Add(Me.specialcharacter201)
-        Me.TabCharacters.Controls.Add(Me.specialcharacter200)
+        Me.TabCharacters.Controls.Add(Me.SpecialCharacter203)
+        Me.TabCharacters.Controls.Add(Me.SpecialCharacter202)
+        Me.TabCharacters.Controls.Add(Me.SpecialCharacter201)
+        Me.TabCharacters.Controls.Add(Me.SpecialCharacter200)
         Me.TabCharacters.Controls.Add(Me.SpecialCharacter235)
         Me.TabCharacters.Controls.Add(Me.SpecialCharacter234)
         Me.TabCharacters.Controls.Add(Me.SpecialCharacter233)
@@ -2381,45 +2381,45 @@ Partial Class Form1
         Me.SpecialCharacter236.TabStop = False
         Me.SpecialCharacter236.UseVisualStyleBackColor = True
         '
-        'specialcharacter203
+        'SpecialCharacter203
         '
-        Me.specialcharacter203.Location = New System.Drawing.Point(413, 31)
-        Me.specialcharacter203.Margin = New System.Windows.Forms.Padding(2)
-        Me.specialcharacter203.Name = "specialcharacter203"
-        Me.specialcharacter203.Size = New System.Drawing.Size(31, 25)
-        Me.specialcharacter203.TabIndex = 44
-        Me.specialcharacter203.TabStop = False
-        Me.specialcharacter203.UseVisualStyleBackColor = True
+        Me.SpecialCharacter203.Location = New System.Drawing.Point(413, 31)
+        Me.SpecialCharacter203.Margin = New System.Windows.Forms.Padding(2)
+        Me.SpecialCharacter203.Name = "SpecialCharacter203"
+        Me.SpecialCharacter203.Size = New System.Drawing.Size(31, 25)
+        Me.SpecialCharacter203.TabIndex = 44
+        Me.SpecialCharacter203.TabStop = False
+        Me.SpecialCharacter203.UseVisualStyleBackColor = True
         '
-        'specialcharacter202
+        'SpecialCharacter202
         '
-        Me.specialcharacter202.Location = New System.Drawing.Point(382, 31)
-        Me.specialcharacter202.Margin = New System.Windows.Forms.Padding(2)
-        Me.specialcharacter202.Name = "specialcharacter202"
-        Me.specialcharacter202.Size = New System.Drawing.Size(31, 25)
-        Me.specialcharacter202.TabIndex = 43
-        Me.specialcharacter202.TabStop = False
-        Me.specialcharacter202.UseVisualStyleBackColor = True
+        Me.SpecialCharacter202.Location = New System.Drawing.Point(382, 31)
+        Me.SpecialCharacter202.Margin = New System.Windows.Forms.Padding(2)
+        Me.SpecialCharacter202.Name = "SpecialCharacter202"
+        Me.SpecialCharacter202.Size = New System.Drawing.Size(31, 25)
+        Me.SpecialCharacter202.TabIndex = 43
+        Me.SpecialCharacter202.TabStop = False
+        Me.SpecialCharacter202.UseVisualStyleBackColor = True
         '
-        'specialcharacter201
+        'SpecialCharacter201
         '
-        Me.specialcharacter201.Location = New System.Drawing.Point(351, 31)
-        Me.specialcharacter201.Margin = New System.Windows.Forms.Padding(2)
-        Me.specialcharacter201.Name = "specialcharacter201"
-        Me.specialcharacter201.Size = New System.Drawing.Size(31, 25)
-        Me.specialcharacter201.TabIndex = 42
-        Me.specialcharacter201.TabStop = False
-        Me.specialcharacter201.UseVisualStyleBackColor = True
+        Me.SpecialCharacter201.Location = New System.Drawing.Point(351, 31)
+        Me.SpecialCharacter201.Margin = New System.Windows.Forms.Padding(2)
+        Me.SpecialCharacter201.Name = "SpecialCharacter201"
+        Me.SpecialCharacter201.Size = New System.Drawing.Size(31, 25)
+        Me.SpecialCharacter201.TabIndex = 42
+        Me.SpecialCharacter201.TabStop = False
+        Me.SpecialCharacter201.UseVisualStyleBackColor = True
         '
-        'specialcharacter200
+        'SpecialCharacter200
         '
-        Me.specialcharacter200.Location = New System.Drawing.Point(320, 31)
-        Me.specialcharacter200.Margin = New System.Windows.Forms.Padding(2)
-        Me.specialcharacter200.Name = "specialcharacter200"
-        Me.specialcharacter200.Size = New System.Drawing.Size(31, 25)
-        Me.specialcharacter200.TabIndex = 41
-        Me.specialcharacter200.TabStop = False
-        Me.specialcharacter200.UseVisualStyleBackColor = True
+        Me.SpecialCharacter200.Location = New System.Drawing.Point(320, 31)
+        Me.SpecialCharacter200.Margin = New System.Windows.Forms.Padding(2)
+        Me.SpecialCharacter200.Name = "SpecialCharacter200"
+        Me.SpecialCharacter200.Size = New System.Drawing.Size(31, 25)
+        Me.SpecialCharacter200.TabIndex = 41
+        Me.SpecialCharacter200.TabStop = False
+        Me.SpecialCharacter200.UseVisualStyleBackColor = True
         '
         'SpecialCharacter235
         '

@@ -274,7 +274,7 @@ Partial Public Class Form1
         TextBox1.Focus()
     End Sub
 
-    Private Sub btnBreak1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
+    Private Sub btnBreak1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBreak1.Click
         ' Only the break markup is wanted, so starttag is emptied to avoid passing on a tag from
         ' an earlier button.
         starttag = ""
@@ -282,13 +282,13 @@ Partial Public Class Form1
         Call InsertTags()
     End Sub
 
-    Private Sub btnBreak2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
+    Private Sub btnBreak2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBreak2.Click
         starttag = ""
         endtag = "<br /><br />"
         Call InsertTags()
     End Sub
 
-    Private Sub btnBreak3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
+    Private Sub btnBreak3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBreak3.Click
         starttag = ""
 
         endtag = "<br clear=""all"" />"
@@ -442,22 +442,22 @@ Partial Public Class Form1
         TextBox1.Focus()
     End Sub
 
-    Private Sub specialcharacter200_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles specialcharacter200.Click
+    Private Sub specialcharacter200_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpecialCharacter200.Click
         TextBox1.SelectedText = "&#200;"
         TextBox1.Focus()
     End Sub
 
-    Private Sub specialcharacter201_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles specialcharacter201.Click
+    Private Sub specialcharacter201_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpecialCharacter201.Click
         TextBox1.SelectedText = "&#201;"
         TextBox1.Focus()
     End Sub
 
-    Private Sub specialcharacter202_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles specialcharacter202.Click
+    Private Sub specialcharacter202_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpecialCharacter202.Click
         TextBox1.SelectedText = "&#202;"
         TextBox1.Focus()
     End Sub
 
-    Private Sub specialcharacter203_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles specialcharacter203.Click
+    Private Sub specialcharacter203_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpecialCharacter203.Click
         TextBox1.SelectedText = "&#203;"
         TextBox1.Focus()
     End Sub

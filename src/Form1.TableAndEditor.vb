@@ -328,7 +328,7 @@ Partial Public Class Form1
         Me.TextBox1.Undo() : Me.TextBox1.Focus()
     End Sub
 
-    Private Sub Button37_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
+    Private Sub btnBreak4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBreak4.Click
         ' Only endtag is set, so this button adds a line break that clears floats and no opening
         ' tag.
         starttag = "" : endtag = "<br clear=""all"" /><br />" : Call InsertTags() ' clear both
@@ -551,20 +551,20 @@ Handles EditorFontArial.CheckedChanged
         ' The style attribute is left open here so the checkbox options can add declarations
         ' before the closing quote.
         starttag = "<p style=""width:700px; text-align:left;"  'ParaWidth 
-        If CheckBox1.Checked = True Then starttag = starttag & " font-size:12pt;"
-        If CheckBox2.Checked = True Then starttag = starttag & " color:" + lblRGBColor.Text + ";"
+        If chkParagraphIncludeFontSize.Checked = True Then starttag = starttag & " font-size:12pt;"
+        If chkParagraphIncludeFontColor.Checked = True Then starttag = starttag & " color:" + lblRGBColor.Text + ";"
         ' "<b>" goes after the ">" of the p tag, so bold sits inside the paragraph.
-        starttag = starttag + """>" : If CheckBox3.Checked = True Then starttag = starttag + "<b>"
+        starttag = starttag + """>" : If chkParagraphIncludeBold.Checked = True Then starttag = starttag + "<b>"
         ' endtag closes b before p, the reverse of the opening order, so the tags stay properly
         ' nested.
-        If CheckBox3.Checked = True Then endtag = "</b></p>" Else endtag = "</p>"
+        If chkParagraphIncludeBold.Checked = True Then endtag = "</b></p>" Else endtag = "</p>"
         Call InsertTags()
     End Sub
 
     Private Sub btnParagraphBold_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         starttag = "<p style=""text-align:left;" 'ParaBold
-        If CheckBox1.Checked = True Then starttag = starttag & " font-size:12pt;"
-        If CheckBox2.Checked = True Then starttag = starttag & " color:" + lblRGBColor.Text + ";"
+        If chkParagraphIncludeFontSize.Checked = True Then starttag = starttag & " font-size:12pt;"
+        If chkParagraphIncludeFontColor.Checked = True Then starttag = starttag & " color:" + lblRGBColor.Text + ";"
         starttag = starttag + """><b>" : endtag = "</b></p>" : Call InsertTags()
     End Sub
 
@@ -574,10 +574,10 @@ Handles EditorFontArial.CheckedChanged
 
     Private Sub btnParagraphJustified_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnParagraphJustified.Click
         starttag = "<p style=""text-align:justify;"
-        If CheckBox1.Checked = True Then starttag = starttag + " font-size:12pt;"
-        If CheckBox2.Checked = True Then starttag = starttag + " color:" + lblRGBColor.Text + ";"
-        starttag = starttag + """>" : If CheckBox3.Checked = True Then starttag = starttag + "<b>"
-        If CheckBox3.Checked = True Then endtag = "</b></p>" Else endtag = "</p>"
+        If chkParagraphIncludeFontSize.Checked = True Then starttag = starttag + " font-size:12pt;"
+        If chkParagraphIncludeFontColor.Checked = True Then starttag = starttag + " color:" + lblRGBColor.Text + ";"
+        starttag = starttag + """>" : If chkParagraphIncludeBold.Checked = True Then starttag = starttag + "<b>"
+        If chkParagraphIncludeBold.Checked = True Then endtag = "</b></p>" Else endtag = "</p>"
         Call InsertTags()
     End Sub
 
@@ -590,10 +590,10 @@ Handles EditorFontArial.CheckedChanged
     Private Sub btnParagraphIndent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnParagraphIndent.Click
         ' The same pattern as the fixed-width paragraph, with a left margin in place of the width.
         starttag = "<p style=""margin-left:50px; text-align:left;" 'ParaIndent
-        If CheckBox1.Checked = True Then starttag = starttag + " font-size: 12pt;"
-        If CheckBox2.Checked = True Then starttag = starttag + " color: " + lblRGBColor.Text + ";"
-        starttag = starttag + """>" : If CheckBox3.Checked = True Then starttag = starttag + "<b>"
-        If CheckBox3.Checked = True Then endtag = "</b></p>" Else endtag = "</p>" 'ParaIndent
+        If chkParagraphIncludeFontSize.Checked = True Then starttag = starttag + " font-size: 12pt;"
+        If chkParagraphIncludeFontColor.Checked = True Then starttag = starttag + " color: " + lblRGBColor.Text + ";"
+        starttag = starttag + """>" : If chkParagraphIncludeBold.Checked = True Then starttag = starttag + "<b>"
+        If chkParagraphIncludeBold.Checked = True Then endtag = "</b></p>" Else endtag = "</p>" 'ParaIndent
         Call InsertTags()
     End Sub
 

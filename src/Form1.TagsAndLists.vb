@@ -113,10 +113,10 @@ Partial Public Class Form1
         SpecialCharacter233.Text = Chr(233)
         SpecialCharacter234.Text = Chr(234)
         SpecialCharacter235.Text = Chr(235)
-        specialcharacter200.Text = Chr(200)
-        specialcharacter201.Text = Chr(201)
-        specialcharacter202.Text = Chr(202)
-        specialcharacter203.Text = Chr(203)
+        SpecialCharacter200.Text = Chr(200)
+        SpecialCharacter201.Text = Chr(201)
+        SpecialCharacter202.Text = Chr(202)
+        SpecialCharacter203.Text = Chr(203)
         SpecialCharacter236.Text = Chr(236)
         SpecialCharacter237.Text = Chr(237)
         SpecialCharacter238.Text = Chr(238)
@@ -322,14 +322,14 @@ Partial Public Class Form1
     End Sub
 
     'italic-------------------
-    Private Sub btnUnderline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUnderline.Click
+    Private Sub btnItalic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnItalic.Click
         starttag = "<i>"
         endtag = "</i>"
         InsertTags()
     End Sub
 
     'underline-------------------
-    Private Sub Button14_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+    Private Sub btnUnderline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUnderline.Click
 
         starttag = "<u>"
         endtag = "</u>"
@@ -352,20 +352,20 @@ Partial Public Class Form1
         ' Style parts are appended inside the open quote, so they must all be added before the
         ' quote and ">" are closed below.
         starttag = "<p style=" & Chr(34) & "text-align:left;"
-        If CheckBox1.Checked Then
+        If chkParagraphIncludeFontSize.Checked Then
             starttag = starttag & " font-size:12pt;"
         End If
-        If CheckBox2.Checked Then
+        If chkParagraphIncludeFontColor.Checked Then
             ' lblRGBColor.Text is inserted as-is as the CSS color value.
             starttag = starttag & " color" & ":" & lblRGBColor.Text & ";"
         End If
         starttag = starttag & Chr(34) & ">"
-        If CheckBox3.Checked Then
+        If chkParagraphIncludeBold.Checked Then
             ' The b tag opens after the p tag closes its start, so "</b></p>" closes them in
             ' reverse order and they nest correctly.
             starttag = starttag & "<b>"
         End If
-        If CheckBox3.Checked Then
+        If chkParagraphIncludeBold.Checked Then
             endtag = "</b></p>"
         Else
             endtag = "</p>"
@@ -375,17 +375,17 @@ Partial Public Class Form1
 
     Private Sub btnParagraphCenter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnParagraphCenter.Click
         starttag = "<p style=" & Chr(34) & "text-align:center;"
-        If CheckBox1.Checked Then
+        If chkParagraphIncludeFontSize.Checked Then
             starttag = starttag & " font-size:12pt;"
         End If
-        If CheckBox2.Checked Then
+        If chkParagraphIncludeFontColor.Checked Then
             starttag = starttag & " color" & ":" & lblRGBColor.Text & ";"
         End If
         starttag = starttag & Chr(34) & ">"
-        If CheckBox3.Checked Then
+        If chkParagraphIncludeBold.Checked Then
             starttag = starttag & "<b>"
         End If
-        If CheckBox3.Checked Then
+        If chkParagraphIncludeBold.Checked Then
             endtag = "</b></p>"
         Else
             endtag = "</p>"
@@ -393,20 +393,19 @@ Partial Public Class Form1
         InsertTags()
     End Sub
 
-    Private Sub btnParagraphBlockquote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnParagraphBlockquote.Click
-        ' This handler emits right alignment.
+    Private Sub btnParagraphRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnParagraphRight.Click
         starttag = "<p style=" & Chr(34) & "text-align:right;"
-        If CheckBox1.Checked Then
+        If chkParagraphIncludeFontSize.Checked Then
             starttag = starttag & " font-size:12pt;"
         End If
-        If CheckBox2.Checked Then
+        If chkParagraphIncludeFontColor.Checked Then
             starttag = starttag & " color" & ":" & lblRGBColor.Text & ";"
         End If
         starttag = starttag & Chr(34) & ">"
-        If CheckBox3.Checked Then
+        If chkParagraphIncludeBold.Checked Then
             starttag = starttag & "<b>"
         End If
-        If CheckBox3.Checked Then
+        If chkParagraphIncludeBold.Checked Then
             endtag = "</b></p>"
         Else
             endtag = "</p>"

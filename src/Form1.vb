@@ -27,19 +27,19 @@ Partial Public Class Form1
     Friend WithEvents btnParagraphIndent As System.Windows.Forms.Button
     Friend WithEvents btnParagraphLeft As System.Windows.Forms.Button
     Friend WithEvents btnParagraphCenter As System.Windows.Forms.Button
-    Friend WithEvents btnParagraphBlockquote As System.Windows.Forms.Button
+    Friend WithEvents btnParagraphRight As System.Windows.Forms.Button
     Friend WithEvents btnSubscript As System.Windows.Forms.Button
     Friend WithEvents btnSuperscript As System.Windows.Forms.Button
-    Friend WithEvents Button14 As System.Windows.Forms.Button
     Friend WithEvents btnUnderline As System.Windows.Forms.Button
+    Friend WithEvents btnItalic As System.Windows.Forms.Button
     Friend WithEvents btnBold As System.Windows.Forms.Button
     Friend WithEvents btnEditCut As System.Windows.Forms.Button
     Friend WithEvents btnEditCopy As System.Windows.Forms.Button
     Friend WithEvents btnEditPaste As System.Windows.Forms.Button
-    Friend WithEvents Button37 As System.Windows.Forms.Button
-    Friend WithEvents Button36 As System.Windows.Forms.Button
-    Friend WithEvents Button35 As System.Windows.Forms.Button
-    Friend WithEvents Button34 As System.Windows.Forms.Button
+    Friend WithEvents btnBreak4 As System.Windows.Forms.Button
+    Friend WithEvents btnBreak3 As System.Windows.Forms.Button
+    Friend WithEvents btnBreak2 As System.Windows.Forms.Button
+    Friend WithEvents btnBreak1 As System.Windows.Forms.Button
     Friend WithEvents btnListItem As System.Windows.Forms.Button
     Friend WithEvents btnListSquare As System.Windows.Forms.Button
     Friend WithEvents btnListCircle As System.Windows.Forms.Button
@@ -101,9 +101,9 @@ Partial Public Class Form1
     Friend WithEvents btnParagraphWidth As System.Windows.Forms.Button
     Friend WithEvents btnSelectAll As System.Windows.Forms.Button
     Friend WithEvents btnParagraphJustified As System.Windows.Forms.Button
-    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkParagraphIncludeFontSize As System.Windows.Forms.CheckBox
+    Friend WithEvents chkParagraphIncludeFontColor As System.Windows.Forms.CheckBox
+    Friend WithEvents chkParagraphIncludeBold As System.Windows.Forms.CheckBox
     ''' <summary>
     ''' The fields from here down are plain private state and not controls, so the designer does not
     ''' touch them. Until they are first assigned, the String fields hold Nothing, response holds 0

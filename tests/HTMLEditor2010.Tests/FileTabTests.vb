@@ -112,9 +112,9 @@ Public Class FileTabTests
     <Fact>
     Public Sub ParagraphCarriesSizeColourAndBold()
         Using form = OpenEditor()
-            form.CheckBox1.Checked = True
-            form.CheckBox2.Checked = True
-            form.CheckBox3.Checked = True
+            form.chkParagraphIncludeFontSize.Checked = True
+            form.chkParagraphIncludeFontColor.Checked = True
+            form.chkParagraphIncludeBold.Checked = True
             form.updownRed.Value = 255
             form.TextBox1.Text = "text"
             form.TextBox1.SelectAll()

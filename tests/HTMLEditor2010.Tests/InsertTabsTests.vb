@@ -41,7 +41,7 @@ Public Class InsertTabsTests
     Public Sub LineBreakAndCharacterButtonsInsertTheirMarkup()
         Using form = OpenEditor()
             form.TextBox1.Text = ""
-            Click(form, form.Button36)
+            Click(form, form.btnBreak3)
             Assert.Equal("<br clear=""all"" />", form.TextBox1.Text)
             form.TextBox1.Text = ""
             Click(form, form.SpecialCharacter233)
