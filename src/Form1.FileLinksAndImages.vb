@@ -167,7 +167,7 @@ Partial Public Class Form1
         TextBox1.Focus()
     End Sub
 
-    Private Sub btnLinksHTTP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLinkInsertHTTP.Click
+    Private Sub btnLinkInsertHTTP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLinkInsertHTTP.Click
         txtLinkURL.Text = "http://www..com/index.html"
         txtLinkURL.SelectionStart = 11
         txtLinkURL.Focus()
@@ -212,7 +212,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnLinksBrowseURL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLinkBrowseURL.Click
+    Private Sub btnLinkBrowseURL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLinkBrowseURL.Click
         OpenFileDialog1.Filter = "HTML Files|*.html;*.htm"
         OpenFileDialog1.FileName = ""
         OpenFileDialog1.Title = "Browse for File to Link To"
@@ -227,7 +227,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnLinksBrowseImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLinkBrowseImage.Click
+    Private Sub btnLinkBrowseImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLinkBrowseImage.Click
         OpenFileDialog1.Filter = "Graphics Files|*.jpg;*.jpeg;*.gif;*.png|JPG Images|*.jpg;*.jpeg|GIF Images|*.gif|PNG Images|*.png"
         OpenFileDialog1.FileName = ""
         OpenFileDialog1.Title = "Browse for Link Image"
@@ -239,7 +239,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub btnLinksInsert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLinkInsert.Click
+    Private Sub btnLinkInsert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLinkInsert.Click
         ' The URL is required, and at least one of link text and link image must be given. The
         ' three branches below rely on that.
         If txtLinkURL.Text = "" Then
@@ -327,7 +327,7 @@ Partial Public Class Form1
         Dim newstring As String
         ' templen is the caret position after "<body>" and its two line breaks, and it is taken
         ' before the closing tags are added.
-        Dim templen
+        Dim templen As Integer
 
         newstring = "<html>" & vbCrLf & vbCrLf
         ' The placeholder text in these template lines is meant for the user to replace by hand in
@@ -634,23 +634,23 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnReplaceEntersWithBR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReplaceEntersWithBR.Click
-        Dim retext, reldtext As String
+        Dim retext, seltext As String
         ' Does nothing when nothing is selected, so no stray "<br />" is inserted.
         If TextBox1.SelectedText = "" Then
             Exit Sub
         End If
 
-        reldtext = TextBox1.SelectedText
+        seltext = TextBox1.SelectedText
         retext = ""
 
-        For x = 0 To reldtext.Length - 1
+        For x = 0 To seltext.Length - 1
             ' The tag goes before the CR, so it lands at the end of each line and the CR LF pair
             ' stays intact. For example, "a" CR LF "b" becomes "a<br />" CR LF "b<br />".
-            If reldtext.Chars(x) = vbCr Then
+            If seltext.Chars(x) = vbCr Then
                 retext = retext + "<br />"
             End If
 
-            retext = retext + reldtext.Chars(x)
+            retext = retext + seltext.Chars(x)
         Next
 
         ' The last line has no CR after it, so its break is appended here.
@@ -659,14 +659,13 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnRemoveHTML_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoveHTML.Click
-        Dim hscript, strHTMLText As String
+        Dim plaintext, strHTMLText As String
         Dim intPos, counter As Integer
-        hscript = ""
+        plaintext = ""
         ' DefaultButton2 makes No the default answer, so pressing Enter keeps the tags.
         response = MsgBox("Are you sure you want to remove all the HTML tags from this document ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2, "Remove Codes ?")
 
-        ' 7 is the value MsgBox returns for No.
-        If response = 7 Then
+        If response = MsgBoxResult.No Then
             Exit Sub
         End If
 
@@ -692,12 +691,12 @@ Partial Public Class Form1
             ' The '>' that brings counter back to zero is itself still markup, so it is excluded
             ' explicitly.
             If counter = 0 And Not strHTMLText.Chars(x) = ">" Then
-                hscript = hscript + strHTMLText.Chars(x)
+                plaintext = plaintext + strHTMLText.Chars(x)
 
             End If
         Next
 
-        TextBox1.SelectedText = hscript
+        TextBox1.SelectedText = plaintext
         ' Puts the caret at the start of the stripped text instead of after it.
         TextBox1.SelectionStart = intPos
         TextBox1.Focus()

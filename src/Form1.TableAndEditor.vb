@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' G=255, B=0 gives "color:#0AFF00;". endtag is cleared so nothing is added after it.
     ''' </summary>
     Private Sub btnFontColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFontColor.Click
-        Dim getredhex, getgreenhex, getbluehex 'as Object
+        Dim getredhex, getgreenhex, getbluehex As String
 
         ' Hex of a byte gives one or two digits, so each channel is padded below.
         getredhex = Trim(Hex(Me.PictureBox49.BackColor.R))
@@ -453,9 +453,9 @@ Partial Public Class Form1
     ''' <summary>
     ''' Inserts five empty list items and puts the caret inside the first one.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnListItem5.Click
+    Private Sub btnListItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnListItem5.Click
 
-        Dim position 'As Object
+        Dim position As Integer
 
         ' The start position is saved before the insert, because assigning SelectedText moves the
         ' caret to the end of the inserted text.
@@ -468,7 +468,7 @@ Partial Public Class Form1
 
     Private Sub btnListItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnListItem10.Click
 
-        Dim position 'As Object
+        Dim position As Integer
 
         position = TextBox1.SelectionStart
         TextBox1.SelectedText = "<li></li>" & vbCrLf & "<li></li>" & vbCrLf & "<li></li>" & vbCrLf & "<li></li>" & vbCrLf & "<li></li>" & vbCrLf & "<li></li>" & vbCrLf & "<li></li>" & vbCrLf & "<li></li>" & vbCrLf & "<li></li>" & vbCrLf & "<li></li>" 'InsertLink10
@@ -531,7 +531,7 @@ Handles EditorFontArial.CheckedChanged
         TextBox1.Font = New Font("Times New Roman", EditorFontSize.Value)
     End Sub
 
-    Private Sub EditorFontTahoma_click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Private Sub EditorFontTahoma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles EditorFontTahoma.CheckedChanged
         TextBox1.Font = New Font("Tahoma", EditorFontSize.Value)
     End Sub

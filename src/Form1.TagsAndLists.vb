@@ -24,11 +24,11 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub InsertList()
         Dim htmlOUT As String = ""
-        Dim txt As Integer = TextBox1.SelectionStart
-        Dim selectedtext As Object = TextBox1.SelectedText
-        Dim SelectedLength As Object = Len(selectedtext)
-        Dim listStart As Object = 1
-        Dim tagsLength
+        Dim selectStart As Integer = TextBox1.SelectionStart
+        Dim selectedtext As String = TextBox1.SelectedText
+        Dim SelectedLength As Integer = Len(selectedtext)
+        Dim listStart As Integer = 1
+        Dim tagsLength As Integer
         htmlOUT = starttag & vbCrLf  '<ol type="A" start="1">\r\nA 
         ' This is the opening tag plus 2 for vbCrLf. It is used later to put the caret inside the
         ' first item when nothing was selected.
@@ -52,7 +52,7 @@ Partial Public Class Form1
         ' This runs only for an empty selection. The 4 is Len("<li>"), so the caret goes inside
         ' the single empty item. Otherwise the caret stays after the inserted block.
         If (SelectedLength = 0) Then
-            TextBox1.SelectionStart = txt + tagsLength + 4
+            TextBox1.SelectionStart = selectStart + tagsLength + 4
             TextBox1.SelectionLength = 0
         End If
         TextBox1.Focus()
@@ -416,7 +416,7 @@ Partial Public Class Form1
 
     'LISTS-------------------------------------------------------------------------------------------------------
     'numbers
-    Private Sub btnList1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnListNumbers.Click
+    Private Sub btnListNumbers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnListNumbers.Click
         starttag = "<ol type=" & Chr(34) & "1" & Chr(34) & " start=" & Chr(34) & "1" & Chr(34) & ">"
         endtag = "</ol>"
         InsertList()
