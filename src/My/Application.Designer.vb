@@ -3,11 +3,6 @@ Namespace My
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
-        Public Sub New()
-            Me.SaveMySettingsOnExit = True
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.HTML_Editor_2010.Form1
         End Sub
